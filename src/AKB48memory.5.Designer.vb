@@ -1,0 +1,51 @@
+Partial Class AKB48memory
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents c22 As System.Windows.Forms.TextBox
+    Friend WithEvents c23 As System.Windows.Forms.TextBox
+    Friend WithEvents c24 As System.Windows.Forms.TextBox
+    Friend WithEvents c25 As System.Windows.Forms.TextBox
+    Friend WithEvents c26 As System.Windows.Forms.TextBox
+    Friend WithEvents c27 As System.Windows.Forms.TextBox
+    Friend WithEvents c28 As System.Windows.Forms.TextBox
+    Friend WithEvents c29 As System.Windows.Forms.TextBox
+    Friend WithEvents c30 As System.Windows.Forms.TextBox
+    Friend WithEvents c31 As System.Windows.Forms.TextBox
+    Friend WithEvents c32 As System.Windows.Forms.TextBox
+    Friend WithEvents c33 As System.Windows.Forms.TextBox
+    Friend WithEvents c34 As System.Windows.Forms.TextBox
+    Friend WithEvents c35 As System.Windows.Forms.TextBox
+    Friend WithEvents c36 As System.Windows.Forms.TextBox
+    Friend WithEvents c37 As System.Windows.Forms.TextBox
+    Friend WithEvents c38 As System.Windows.Forms.TextBox
+    Friend WithEvents c39 As System.Windows.Forms.TextBox
+    Friend WithEvents c40 As System.Windows.Forms.TextBox
+    Friend WithEvents c41 As System.Windows.Forms.TextBox
+    Friend WithEvents c42 As System.Windows.Forms.TextBox
+    Friend WithEvents c43 As System.Windows.Forms.TextBox
+    Friend WithEvents c44 As System.Windows.Forms.TextBox
+    Friend WithEvents ret1 As System.Windows.Forms.Timer
+    Friend WithEvents c45 As System.Windows.Forms.TextBox
+    Friend WithEvents c46 As System.Windows.Forms.TextBox
+    Friend WithEvents c47 As System.Windows.Forms.TextBox
+    Friend WithEvents c48 As System.Windows.Forms.TextBox
+    Friend WithEvents c49 As System.Windows.Forms.TextBox
+    Friend WithEvents c50 As System.Windows.Forms.TextBox
+    Friend WithEvents c51 As System.Windows.Forms.TextBox
+    Friend WithEvents c52 As System.Windows.Forms.TextBox
+    Friend WithEvents c53 As System.Windows.Forms.TextBox
+    Friend WithEvents c54 As System.Windows.Forms.TextBox
+    Friend WithEvents c55 As System.Windows.Forms.TextBox
+    Friend WithEvents c56 As System.Windows.Forms.TextBox
+    Friend WithEvents c57 As System.Windows.Forms.TextBox
+    Friend WithEvents c58 As System.Windows.Forms.TextBox
+    Friend WithEvents c59 As System.Windows.Forms.TextBox
+    Friend WithEvents c60 As System.Windows.Forms.TextBox
+    Friend WithEvents c61 As System.Windows.Forms.TextBox
+    Friend WithEvents c62 As System.Windows.Forms.TextBox
+    Friend WithEvents c63 As System.Windows.Forms.TextBox
+    Friend WithEvents c64 As System.Windows.Forms.TextBox
+    Friend WithEvents c65 As System.Windows.Forms.TextBox
+    Friend WithEvents c66 As System.Windows.Forms.TextBox
+    Friend WithEvents c67 As System.Windows.Forms.TextBox
+End Class
