@@ -1,8 +1,3 @@
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.Linq
-Imports System.Threading
-
 ''' <summary>
 ''' The built AKB48memory.exe, started with mono as a player starts it, on this test's display.
 ''' Its window is found and clicked with xdotool.
