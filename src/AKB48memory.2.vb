@@ -258,18 +258,18 @@ Partial Public Class AKB48memory
         Controls("m" & b1).Visible = False
         TextBox2.Text = b1
         TextBox3.Text = Controls("p" & b1).Tag
-        ' Each loop draws again until the new slot differs from all earlier picks, so the hidden
-        ' slots are distinct. With 12 slots the loops always end.
-        Do While (b2 = b1)
+        ' Each loop draws at least once, and again until the new slot differs from all earlier
+        ' picks, so the hidden slots are distinct. With 12 slots the loops always end.
+        Do
             Randomize()
             b2 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b2 = b1)
         Controls("m" & b2).Visible = False
 
-        Do While (b3 = b1) Or (b3 = b2)
+        Do
             Randomize()
             b3 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b3 = b1) Or (b3 = b2)
         Controls("m" & b3).Visible = False
     End Sub
     ''' <summary>
@@ -287,26 +287,26 @@ Partial Public Class AKB48memory
         Controls("m" & b1).Visible = False
         TextBox2.Text = b1
         TextBox3.Text = Controls("p" & b1).Tag
-        Do While (b2 = b1)
+        Do
             Randomize()
             b2 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b2 = b1)
         Controls("m" & b2).Visible = False
 
-        Do While (b3 = b1) Or (b3 = b2)
+        Do
             Randomize()
             b3 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b3 = b1) Or (b3 = b2)
         Controls("m" & b3).Visible = False
-        Do While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
+        Do
             Randomize()
             b4 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
         Controls("m" & b4).Visible = False
-        Do While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
+        Do
             Randomize()
             b5 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
         Controls("m" & b5).Visible = False
     End Sub
     ''' <summary>
@@ -326,36 +326,36 @@ Partial Public Class AKB48memory
         Controls("m" & b1).Visible = False
         TextBox2.Text = b1
         TextBox3.Text = Controls("p" & b1).Tag
-        Do While (b2 = b1)
+        Do
             Randomize()
             b2 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b2 = b1)
         Controls("m" & b2).Visible = False
 
-        Do While (b3 = b1) Or (b3 = b2)
+        Do
             Randomize()
             b3 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b3 = b1) Or (b3 = b2)
         Controls("m" & b3).Visible = False
-        Do While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
+        Do
             Randomize()
             b4 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
         Controls("m" & b4).Visible = False
-        Do While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
+        Do
             Randomize()
             b5 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
         Controls("m" & b5).Visible = False
-        Do While (b6 = b1) Or (b6 = b2) Or (b6 = b3) Or (b6 = b4) Or (b6 = b5)
+        Do
             Randomize()
             b6 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b6 = b1) Or (b6 = b2) Or (b6 = b3) Or (b6 = b4) Or (b6 = b5)
         Controls("m" & b6).Visible = False
-        Do While (b7 = b1) Or (b7 = b2) Or (b7 = b3) Or (b7 = b4) Or (b7 = b5) Or (b7 = b6)
+        Do
             Randomize()
             b7 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b7 = b1) Or (b7 = b2) Or (b7 = b3) Or (b7 = b4) Or (b7 = b5) Or (b7 = b6)
         Controls("m" & b7).Visible = False
     End Sub
     ''' <summary>
@@ -377,46 +377,46 @@ Partial Public Class AKB48memory
         Controls("m" & b1).Visible = False
         TextBox2.Text = b1
         TextBox3.Text = Controls("p" & b1).Tag
-        Do While (b2 = b1)
+        Do
             Randomize()
             b2 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b2 = b1)
         Controls("m" & b2).Visible = False
 
-        Do While (b3 = b1) Or (b3 = b2)
+        Do
             Randomize()
             b3 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b3 = b1) Or (b3 = b2)
         Controls("m" & b3).Visible = False
-        Do While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
+        Do
             Randomize()
             b4 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b4 = b1) Or (b4 = b2) Or (b4 = b3)
         Controls("m" & b4).Visible = False
-        Do While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
+        Do
             Randomize()
             b5 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b5 = b1) Or (b5 = b2) Or (b5 = b3) Or (b5 = b4)
         Controls("m" & b5).Visible = False
-        Do While (b6 = b1) Or (b6 = b2) Or (b6 = b3) Or (b6 = b4) Or (b6 = b5)
+        Do
             Randomize()
             b6 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b6 = b1) Or (b6 = b2) Or (b6 = b3) Or (b6 = b4) Or (b6 = b5)
         Controls("m" & b6).Visible = False
-        Do While (b7 = b1) Or (b7 = b2) Or (b7 = b3) Or (b7 = b4) Or (b7 = b5) Or (b7 = b6)
+        Do
             Randomize()
             b7 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b7 = b1) Or (b7 = b2) Or (b7 = b3) Or (b7 = b4) Or (b7 = b5) Or (b7 = b6)
         Controls("m" & b7).Visible = False
-        Do While (b8 = b1) Or (b8 = b2) Or (b8 = b3) Or (b8 = b4) Or (b8 = b5) Or (b8 = b6) Or (b8 = b7)
+        Do
             Randomize()
             b8 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b8 = b1) Or (b8 = b2) Or (b8 = b3) Or (b8 = b4) Or (b8 = b5) Or (b8 = b6) Or (b8 = b7)
         Controls("m" & b8).Visible = False
-        Do While (b9 = b1) Or (b9 = b2) Or (b9 = b3) Or (b9 = b4) Or (b9 = b5) Or (b9 = b6) Or (b9 = b7) Or (b9 = b8)
+        Do
             Randomize()
             b9 = Int(12 * Rnd()) + 1
-        Loop
+        Loop While (b9 = b1) Or (b9 = b2) Or (b9 = b3) Or (b9 = b4) Or (b9 = b5) Or (b9 = b6) Or (b9 = b7) Or (b9 = b8)
         Controls("m" & b9).Visible = False
     End Sub
     ''' <summary>

@@ -35,6 +35,22 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub TheOtherHiddenSlotsAreDrawnToo()
+        Using game = NewGame()
+            Dim slot1AlwaysHidden As Boolean = True
+            For round As Integer = 1 To 10
+                game.level1.Enabled = True
+                Click(game, "level1")
+                If game.TextBox2.Text <> "1" AndAlso game.m1.Visible Then slot1AlwaysHidden = False
+                For i As Integer = 1 To 12
+                    game.Controls("m" & i).Visible = True
+                Next
+            Next
+            Assert.False(slot1AlwaysHidden)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RightAnswerOpensTheNextLevel()
         Using game = NewGame()
             StartLevel(game, 1)
