@@ -27,10 +27,9 @@ Partial Public Class AKB48memory
 
                     Dim openCmd As String
                     openCmd = String.Format("open ""{0}"" alias MySound01", midiFilePath)
-                    Dim retStr As String = ""
                     ' Each sound has its own alias. The paired timer stops and closes it, so the
                     ' same alias can be opened again on a later answer.
-                    mciSendString(openCmd, retStr, 0, 0)
+                    mciSendString(openCmd, "", 0, 0)
 
                     Dim playCmd As String = "play MySound01"
                     mciSendString(playCmd, "", 0, 0)
@@ -67,8 +66,7 @@ Partial Public Class AKB48memory
 
                     Dim openCmd As String
                     openCmd = String.Format("open ""{0}"" alias MySound02", midiFilePath)
-                    Dim retStr As String = ""
-                    mciSendString(openCmd, retStr, 0, 0)
+                    mciSendString(openCmd, "", 0, 0)
 
                     Dim playCmd As String = "play MySound02"
                     mciSendString(playCmd, "", 0, 0)
@@ -215,8 +213,7 @@ Partial Public Class AKB48memory
 
         Dim openCmd As String
         openCmd = String.Format("open ""{0}"" alias MySound03", midiFilePath)
-        Dim retStr As String = ""
-        mciSendString(openCmd, retStr, 0, 0)
+        mciSendString(openCmd, "", 0, 0)
 
         Dim playCmd As String = "play MySound03"
         mciSendString(playCmd, "", 0, 0)
@@ -477,34 +474,22 @@ Partial Public Class AKB48memory
     ''' Stop, then close, frees the MySound02 alias for the next wrong answer.
     ''' </summary>
     Private Sub hazuret_Tick_1(sender As Object, e As EventArgs) Handles hazuret.Tick
-        Dim stop2 As String = "stop MySound02"
-        Dim retStr As String = ""
-        mciSendString(stop2, retStr, 0, 0)
-
-        Dim playCmd As String = "close MySound02"
-        mciSendString(playCmd, "", 0, 0)
+        mciSendString("stop MySound02", "", 0, 0)
+        mciSendString("close MySound02", "", 0, 0)
         hazuret.Enabled = False
 
     End Sub
 
     Private Sub seikait_Tick_1(sender As Object, e As EventArgs) Handles seikait.Tick
-        Dim stop2 As String = "stop MySound01"
-        Dim retStr As String = ""
-        mciSendString(stop2, retStr, 0, 0)
-
-        Dim playCmd As String = "close MySound01"
-        mciSendString(playCmd, "", 0, 0)
+        mciSendString("stop MySound01", "", 0, 0)
+        mciSendString("close MySound01", "", 0, 0)
         seikait.Enabled = False
 
     End Sub
 
     Private Sub openst_Tick(sender As Object, e As EventArgs) Handles openst.Tick
-        Dim stop2 As String = "stop MySound03"
-        Dim retStr As String = ""
-        mciSendString(stop2, retStr, 0, 0)
-
-        Dim playCmd As String = "close MySound03"
-        mciSendString(playCmd, "", 0, 0)
+        mciSendString("stop MySound03", "", 0, 0)
+        mciSendString("close MySound03", "", 0, 0)
         openst.Enabled = False
     End Sub
 
@@ -544,8 +529,7 @@ Partial Public Class AKB48memory
 
         Dim openCmd As String
         openCmd = String.Format("open ""{0}"" alias MySound04", midiFilePath)
-        Dim retStr As String = ""
-        mciSendString(openCmd, retStr, 0, 0)
+        mciSendString(openCmd, "", 0, 0)
 
         Dim playCmd As String = "play MySound04"
         mciSendString(playCmd, "", 0, 0)
@@ -564,12 +548,8 @@ Partial Public Class AKB48memory
     End Sub
 
     Private Sub endt2_Tick(sender As Object, e As EventArgs) Handles endt2.Tick
-        Dim stop2 As String = "stop MySound04"
-        Dim retStr As String = ""
-        mciSendString(stop2, retStr, 0, 0)
-
-        Dim playCmd As String = "close MySound04"
-        mciSendString(playCmd, "", 0, 0)
+        mciSendString("stop MySound04", "", 0, 0)
+        mciSendString("close MySound04", "", 0, 0)
         endt2.Enabled = False
 
     End Sub
