@@ -22,11 +22,11 @@ Partial Public Class AKB48memory
                 ' button matches when its Tag equals that member's Tag.
                 If Controls("n" & n).Tag = Val(TextBox3.Text) Then
 
-                    Dim midiFilePath As String
-                    midiFilePath = Application.StartupPath & "\mayu2.mp3"
+                    Dim mp3FilePath As String
+                    mp3FilePath = Application.StartupPath & "\mayu2.mp3"
 
                     Dim openCmd As String
-                    openCmd = String.Format("open ""{0}"" alias MySound01", midiFilePath)
+                    openCmd = String.Format("open ""{0}"" alias MySound01", mp3FilePath)
                     ' Each sound has its own alias. The paired timer stops and closes it, so the
                     ' same alias can be opened again on a later answer.
                     mciSendString(openCmd, "", 0, 0)
@@ -61,11 +61,11 @@ Partial Public Class AKB48memory
                             endt1.Enabled = True
                     End Select
                 Else
-                    Dim midiFilePath As String
-                    midiFilePath = Application.StartupPath & "\hazure.mp3"
+                    Dim mp3FilePath As String
+                    mp3FilePath = Application.StartupPath & "\hazure.mp3"
 
                     Dim openCmd As String
-                    openCmd = String.Format("open ""{0}"" alias MySound02", midiFilePath)
+                    openCmd = String.Format("open ""{0}"" alias MySound02", mp3FilePath)
                     mciSendString(openCmd, "", 0, 0)
 
                     Dim playCmd As String = "play MySound02"
@@ -208,11 +208,11 @@ Partial Public Class AKB48memory
         hyot.Enabled = True
 
         'オープニング
-        Dim midiFilePath As String
-        midiFilePath = Application.StartupPath & "\opens.mp3"
+        Dim mp3FilePath As String
+        mp3FilePath = Application.StartupPath & "\opens.mp3"
 
         Dim openCmd As String
-        openCmd = String.Format("open ""{0}"" alias MySound03", midiFilePath)
+        openCmd = String.Format("open ""{0}"" alias MySound03", mp3FilePath)
         mciSendString(openCmd, "", 0, 0)
 
         Dim playCmd As String = "play MySound03"
@@ -524,11 +524,11 @@ Partial Public Class AKB48memory
                 Controls("m" & Count).Text = "と"
 
         End Select
-        Dim midiFilePath As String
-        midiFilePath = Application.StartupPath & "\b.mp3"
+        Dim mp3FilePath As String
+        mp3FilePath = Application.StartupPath & "\b.mp3"
 
         Dim openCmd As String
-        openCmd = String.Format("open ""{0}"" alias MySound04", midiFilePath)
+        openCmd = String.Format("open ""{0}"" alias MySound04", mp3FilePath)
         mciSendString(openCmd, "", 0, 0)
 
         Dim playCmd As String = "play MySound04"

@@ -13,8 +13,6 @@ Partial Public Class AKB48memory
         End Try
     End Sub
 
-    'Windows フォーム デザイナーで必要です。
-
     Private Sub endt3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles endt3.Tick
         Static cnt As Integer = 0
         Dim r As Integer
@@ -28,7 +26,7 @@ Partial Public Class AKB48memory
     End Sub
 
     Private Sub endt4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles endt4.Tick
-        Dim p, n, s As String
+        Dim n, s As String
         ' Controls p1 to p12 and m1 to m12 must exist.
         For i As Integer = 1 To 12
             Me.Controls("p" & i).Visible = False
@@ -44,9 +42,9 @@ Partial Public Class AKB48memory
         ' Rnd is below 1, so this yields 0 to 6, one case per song.
         Select Case CInt(Int(7 * Rnd()))
             Case 0
-                p = Application.StartupPath & "\chance.mp3"
+                n = Application.StartupPath & "\chance.mp3"
                 ' The path is quoted so a startup folder with spaces still opens.
-                s = String.Format("open ""{0}"" alias MySound05", p)
+                s = String.Format("open ""{0}"" alias MySound05", n)
                 'mp3ファイルを開く
                 Call mciSendString(s, "", 0, 0)
                 ' Without the wait flag, play returns at once, so the slideshow starts while the
