@@ -422,13 +422,6 @@ Partial Public Class AKB48memory
     Private Sub le5()
         Dim b1 As Integer
         Dim b2 As Integer = 1
-        Dim b3 As Integer = 1
-        Dim b4 As Integer = 1
-        Dim b5 As Integer = 1
-        Dim b6 As Integer = 1
-        Dim b7 As Integer = 1
-        Dim b8 As Integer = 1
-        Dim b9 As Integer = 1
         level5.Enabled = False
         Randomize()
         b1 = Int(12 * Rnd()) + 1

@@ -40,7 +40,7 @@ Partial Public Class AKB48memory
         ' Seeds from the system timer, so each relaunch can pick a different song.
         Randomize()
         ' Rnd is below 1, so this yields 0 to 6, one case per song.
-        Select Case CInt(Int(7 * Rnd()))
+        Select Case Int(7 * Rnd())
             Case 0
                 n = Application.StartupPath & "\chance.mp3"
                 ' The path is quoted so a startup folder with spaces still opens.
