@@ -247,8 +247,8 @@ Partial Public Class AKB48memory
     ''' </summary>
     Private Sub le1()
         Dim b1 As Integer
-        Dim b2 As Integer = 1
-        Dim b3 As Integer = 1
+        Dim b2 As Integer
+        Dim b3 As Integer
         level1.Enabled = False
         Randomize()
         b1 = Int(12 * Rnd()) + 1
@@ -274,10 +274,10 @@ Partial Public Class AKB48memory
     ''' </summary>
     Private Sub le2()
         Dim b1 As Integer
-        Dim b2 As Integer = 1
-        Dim b3 As Integer = 1
-        Dim b4 As Integer = 1
-        Dim b5 As Integer = 1
+        Dim b2 As Integer
+        Dim b3 As Integer
+        Dim b4 As Integer
+        Dim b5 As Integer
         level2.Enabled = False
         Randomize()
         b1 = Int(12 * Rnd()) + 1
@@ -311,12 +311,12 @@ Partial Public Class AKB48memory
     ''' </summary>
     Private Sub le3()
         Dim b1 As Integer
-        Dim b2 As Integer = 1
-        Dim b3 As Integer = 1
-        Dim b4 As Integer = 1
-        Dim b5 As Integer = 1
-        Dim b6 As Integer = 1
-        Dim b7 As Integer = 1
+        Dim b2 As Integer
+        Dim b3 As Integer
+        Dim b4 As Integer
+        Dim b5 As Integer
+        Dim b6 As Integer
+        Dim b7 As Integer
         level3.Enabled = False
         Randomize()
         b1 = Int(12 * Rnd()) + 1
@@ -360,14 +360,14 @@ Partial Public Class AKB48memory
     ''' </summary>
     Private Sub le4()
         Dim b1 As Integer
-        Dim b2 As Integer = 1
-        Dim b3 As Integer = 1
-        Dim b4 As Integer = 1
-        Dim b5 As Integer = 1
-        Dim b6 As Integer = 1
-        Dim b7 As Integer = 1
-        Dim b8 As Integer = 1
-        Dim b9 As Integer = 1
+        Dim b2 As Integer
+        Dim b3 As Integer
+        Dim b4 As Integer
+        Dim b5 As Integer
+        Dim b6 As Integer
+        Dim b7 As Integer
+        Dim b8 As Integer
+        Dim b9 As Integer
         level4.Enabled = False
         Randomize()
         b1 = Int(12 * Rnd()) + 1
